@@ -312,6 +312,16 @@ namespace BpNT
         [DispId(2)]
         [return: MarshalAs(UnmanagedType.Struct)]
         public virtual extern object get_Values([In, MarshalAs(UnmanagedType.BStr)] string Name);
+        
+        /// <summary>
+        /// Item is the default member, so callers write DataSetInfos("Mandant") and get the typed
+        /// AutoDataSetInfo back without a cast.
+        /// </summary>
+        [DispId(0)]
+        public virtual extern AutoDataSetInfo this[[In, MarshalAs(UnmanagedType.BStr)] string Name] {
+            [return: MarshalAs(UnmanagedType.Interface)]
+            get;
+        }
     }
 
     [Guid("2259F11D-5879-4C17-A94E-EF64A8486E81")]

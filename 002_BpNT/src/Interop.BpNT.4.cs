@@ -540,6 +540,20 @@ namespace BpNT {
     [TypeLibTypeAttribute(((short)(4160)))]
     public interface IAutoFields : IAutoBase, System.Collections.IEnumerable {
         
+        #region Property Definition
+        /// <summary>
+        /// Item is the default member, so callers write Fields("Nr") or Indices.Item("Hash") and
+        /// get the typed AutoField back.
+        /// </summary>
+        [DispIdAttribute(0)]
+        AutoField this[[In()] [MarshalAs(UnmanagedType.BStr)] string Name] {
+            [return: MarshalAs(UnmanagedType.Interface)]
+            [MethodImplAttribute(MethodImplOptions.InternalCall)]
+            [DispIdAttribute(0)]
+            get ;
+        }
+        #endregion
+        
         #region Method Definition
         /// <summary>
         /// This works the same way as the other collections. DispId -4 with the EnumVariant
@@ -707,6 +721,20 @@ namespace BpNT {
     [GuidAttribute("E82DA385-AEBA-11D2-B965-004005232B30")]
     [TypeLibTypeAttribute(((short)(4160)))]
     public interface IAutoIndices : BpNT.IAutoBase, System.Collections.IEnumerable {
+        
+        #region Property Definition
+        /// <summary>
+        /// Item is the default member, so callers write Fields("Nr") or Indices.Item("Hash") and
+        /// get the typed AutoIndex back.
+        /// </summary>
+        [DispIdAttribute(0)]
+        AutoIndex this[[In()] [MarshalAs(UnmanagedType.BStr)] string Name] {
+            [return: MarshalAs(UnmanagedType.Interface)]
+            [MethodImplAttribute(MethodImplOptions.InternalCall)]
+            [DispIdAttribute(0)]
+            get ;
+        }
+        #endregion
         
         #region Method Definition
         /// <summary>

@@ -1,4 +1,5 @@
 Imports BpNT
+Imports Application = System.Windows.Forms.Application
 Imports ValteNor.mdlBPNext_Mini
 
 Public Class frmHauptform
