@@ -440,8 +440,9 @@ EndeB:
         BPAnmeldename = INIAccess.INIRead(DateipfadName, "BPANMELDUNG", "ANMELDENAME", "<ANMELDENAME>")
 
         entschluesselt = INIAccess.INIRead(DateipfadName, "BPANMELDUNG", "KENNWORT", "")
-        ' Encrypted ini values are decrypted with the same key as the licence file.
-        entschluesselt = Text_Entschluesseln(Lizenzschlüssel, entschluesselt, True)
+        ' Encrypted ini values are decrypted with the key string that ValteNor's IniSpeichern
+        ' encrypts them with; the licence file has its own key.
+        entschluesselt = Text_Entschluesseln("<TEXT_SCHLUESSEL>", entschluesselt, True)
         BPKennwort = entschluesselt
 
         BPMandant = INIAccess.INIRead(DateipfadName, "BPANMELDUNG", "MANDANT", "<MANDANT>")
@@ -450,7 +451,7 @@ EndeB:
         SMTPServer = INIAccess.INIRead(DateipfadName, "MAIL", "SERVER", "<MAILSERVERADRESSE>")
         SMTPAbsender = INIAccess.INIRead(DateipfadName, "MAIL", "ABSENDER", "<ABSENDER>")
         entschluesselt = INIAccess.INIRead(DateipfadName, "MAIL", "AUTHPASSWORD", "")
-        entschluesselt = Text_Entschluesseln(Lizenzschlüssel, entschluesselt, True)
+        entschluesselt = Text_Entschluesseln("<TEXT_SCHLUESSEL>", entschluesselt, True)
         SMTPAuthPassword = entschluesselt
         SMTPAuthUserName = INIAccess.INIRead(DateipfadName, "MAIL", "AUTHUSERNAME", "<BENUTZER>")
         SMTPEmpfaenger = INIAccess.INIRead(DateipfadName, "MAIL", "EMPFAENGER", "<EMPFÄNGER>")
