@@ -61,7 +61,7 @@ Module TestMain
         File.WriteAllLines(IniPfad, lines)
     End Sub
 
-    ''' <summary>The text of the one log whose name starts with prefix (BRIVALIA_Protokoll, \Admin_Protokoll).</summary>
+    ''' <summary>The text of the one log whose name starts with prefix (BRIVALIA_Protokoll, Admin_Protokoll).</summary>
     Function Log(prefix As String) As String
         Dim files = Directory.GetFiles(Folder & "Protokoll", "*.txt").Where(Function(f) Path.GetFileName(f).StartsWith(prefix)).ToList()
         Check(files.Count = 1, files.Count & " logs " & prefix)
