@@ -412,7 +412,10 @@ EndeB:
         Protokoll.WriteEntry("Das Programm wird beendet.", 999)
         Protokoll.Close()
         If ProtokollordnerÖffnen Then
-            mystartinfo.FileName = AppDomain.CurrentDomain.BaseDirectory & "\" & "Protokoll"
+            ' The folder goes to Explorer by name: a folder handed to Process.Start alone reaches
+            ' no shell under Mono.
+            mystartinfo.FileName = "explorer.exe"
+            mystartinfo.Arguments = """" & AppDomain.CurrentDomain.BaseDirectory & "\" & "Protokoll" & """"
             mystartinfo.WindowStyle = ProcessWindowStyle.Normal
             Start(mystartinfo)
         End If

@@ -75,7 +75,10 @@ Public Class frmHauptform
 
     Private Sub cmdProtokollordnerÖffnen_Click(sender As Object, e As EventArgs) Handles cmdProtokollordnerÖffnen.Click
         Dim stinfo As New ProcessStartInfo
-        stinfo.FileName = Application.StartupPath & "\Protokoll"
+        ' Folders go to Explorer by name: a folder handed to Process.Start alone reaches no shell
+        ' under Mono.
+        stinfo.FileName = "explorer.exe"
+        stinfo.Arguments = """" & Application.StartupPath & "\Protokoll" & """"
         stinfo.WindowStyle = ProcessWindowStyle.Normal
         Process.Start(stinfo)
     End Sub
@@ -403,14 +406,16 @@ Ende:
 
     Private Sub cmdOrdnerAZOpen_Click(sender As Object, e As EventArgs) Handles cmdOrdnerAZOpen.Click
         Dim stinfo As New ProcessStartInfo
-        stinfo.FileName = txtOrdnerAZ.Text
+        stinfo.FileName = "explorer.exe"
+        stinfo.Arguments = """" & txtOrdnerAZ.Text & """"
         stinfo.WindowStyle = ProcessWindowStyle.Normal
         Process.Start(stinfo)
     End Sub
 
     Private Sub cmdOrdnerArchivOpen_Click(sender As Object, e As EventArgs) Handles cmdOrdnerArchivOpen.Click
         Dim stinfo As New ProcessStartInfo
-        stinfo.FileName = txtOrdnerArchiv.Text
+        stinfo.FileName = "explorer.exe"
+        stinfo.Arguments = """" & txtOrdnerArchiv.Text & """"
         stinfo.WindowStyle = ProcessWindowStyle.Normal
         Process.Start(stinfo)
     End Sub
@@ -660,18 +665,19 @@ Weitermachen:
             MsgBox(Meldung)
             Exit Sub
         End If
-        ' The shell opens the PDF with the program associated with .pdf. If that fails, the error
+        ' Explorer opens the PDF with the program associated with .pdf. If that fails, the error
         ' is ignored.
         Try
             'wird unter Windows gestartet
-            Process.Start(HilfeDatei)
+            Process.Start("explorer.exe", """" & HilfeDatei & """")
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub cmdLizenzordner_Click(sender As Object, e As EventArgs) Handles cmdLizenzordner.Click
         Dim stinfo As New ProcessStartInfo
-        stinfo.FileName = Application.StartupPath
+        stinfo.FileName = "explorer.exe"
+        stinfo.Arguments = """" & Application.StartupPath & """"
         stinfo.WindowStyle = ProcessWindowStyle.Normal
         Process.Start(stinfo)
     End Sub
