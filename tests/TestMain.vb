@@ -71,8 +71,8 @@ Module TestMain
     End Function
 
     ''' <summary>Runs BRIVALIA as the README starts it and returns its log.</summary>
-    Function RunBrivalia() As String
-        If Directory.Exists(Folder & "Protokoll") Then Directory.Delete(Folder & "Protokoll", True)
+    Function RunBrivalia(Optional ohneAlteLogs As Boolean = True) As String
+        If ohneAlteLogs AndAlso Directory.Exists(Folder & "Protokoll") Then Directory.Delete(Folder & "Protokoll", True)
         Dim start As New ProcessStartInfo("mono", "BRIVALIA.exe") With {.WorkingDirectory = Folder, .UseShellExecute = False,
             .RedirectStandardOutput = True, .RedirectStandardError = True}
         Using p = Process.Start(start)
