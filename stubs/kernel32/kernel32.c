@@ -171,7 +171,7 @@ int WritePrivateProfileStringW(const char *app, const char *key, const char *val
         text = malloc(strlen(key) + strlen(value) + 2);
         sprintf(text, "%s=%s", key, value);
         if (start < 0) {
-            ini.lines = realloc(ini.lines, sizeof(char *) * (ini.count + 2));
+            ini.lines = realloc(ini.lines, sizeof(char *) * (ini.count + 1));
             start = ini.count++;
             ini.lines[start] = malloc(strlen(app) + 3);
             sprintf(ini.lines[start], "[%s]", app);
