@@ -208,7 +208,7 @@ namespace BpNT
         private readonly Func<DataRow, bool> filter;
         private List<DataRow> rows;
         private int position;
-        private string index;
+        private string[] indexFields;   // key fields of the selected index
         internal DataRow Buffer;        // the record being appended, or the key being set
         private bool settingKey;
 
@@ -271,18 +271,16 @@ namespace BpNT
 
         internal void SelectIndex(string name)
         {
-            if (!Store.Indices.ContainsKey(Table.TableName + "." + name)) throw new COMException("Der Index " + name + " ist nicht vorhanden.");
-            index = name;
+            if (!Store.Indices.TryGetValue(Table.TableName + "." + name, out indexFields)) throw new COMException("Der Index " + name + " ist nicht vorhanden.");
         }
 
         private bool GotoKey()
         {
-            if (!settingKey || index == null) throw new COMException("GotoKey ohne SetKey und Index.");
+            if (!settingKey || indexFields == null) throw new COMException("GotoKey ohne SetKey und Index.");
             var key = Buffer;
             Buffer = null;
             settingKey = false;
-            var fields = Store.Indices[Table.TableName + "." + index];
-            var found = rows.FindIndex(r => fields.All(f => Equals(r[f], key[f])));
+            var found = rows.FindIndex(r => indexFields.All(f => Equals(r[f], key[f])));
             if (found < 0) return false;
             position = found;
             return true;
