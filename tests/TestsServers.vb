@@ -65,11 +65,15 @@ Module TestsServers
         Check(SilentCheck() = DialogResult.No, "unreachable server counts as update")
     End Sub
 
-    Friend Function UpdateDialog() As ValteNor.FrmCheckforUpdates
+    Friend Function UpdateDialog(Optional clickLink As Boolean = False) As ValteNor.FrmCheckforUpdates
         Dim shown As ValteNor.FrmCheckforUpdates = Nothing
         Dim form = OpenValteNor()
         Dialogs(Sub() form.cmdUpdateCheck.PerformClick(), Sub(f)
+                                                            If TypeOf f IsNot ValteNor.FrmCheckforUpdates Then f.Close() : Return
+                                                            Dim first = shown Is Nothing
                                                             shown = CType(f, ValteNor.FrmCheckforUpdates)
+                                                            ' The click runs outside the timer's tick, so that an error box it shows is closed by the next tick.
+                                                            If clickLink AndAlso first Then shown.BeginInvoke(Sub() GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(shown.llblDownloadlink, {New LinkLabelLinkClickedEventArgs(shown.llblDownloadlink.Links(0))})) : Return
                                                             shown.cmdOK.PerformClick()
                                                         End Sub)
         CloseValteNor(form)
@@ -78,12 +82,14 @@ Module TestsServers
 
     Public Sub UpdateDialogShowsChangesAboveCurrentVersion()
         Dim p = UpdateServer("http://download.example/LORVINEX-1003.zip" & vbCrLf & "V:1003 Neue Funktion" & vbCrLf & "V:1002 Alte Funktion")
+        ExplorerLeeren()
         Try
-            Dim shown = UpdateDialog()
+            Dim shown = UpdateDialog(clickLink:=True)
             CheckContains(shown.txtChange.Text, "Eine neue Programmversion wurde gefunden.")
             CheckContains(shown.txtChange.Text, "V:1003 Neue Funktion")
             Check(Not shown.txtChange.Text.Contains("V:1002") AndAlso Not shown.txtChange.Text.Contains("download.example"), shown.txtChange.Text)
             Check(shown.llblDownloadlink.Text = "http://download.example/LORVINEX-1003.zip", shown.llblDownloadlink.Text)
+            Check(Geoeffnet(1).SequenceEqual({"http://download.example/LORVINEX-1003.zip"}), String.Join("|", Geoeffnet(1)))
         Finally
             p.Kill()
         End Try
@@ -168,9 +174,14 @@ Module TestsServers
         Return If(IO.File.Exists(file), IO.File.ReadAllLines(file), {})
     End Function
 
-    Public Sub FoldersAndManualGoToExplorer()
+    ''' <summary>Puts the Explorer stand-in on PATH with nothing opened yet.</summary>
+    Friend Sub ExplorerLeeren()
         Environment.SetEnvironmentVariable("PATH", Folder.TrimEnd("/"c) & ":" & Environment.GetEnvironmentVariable("PATH"))
         If File.Exists(Folder & "explorer.txt") Then File.Delete(Folder & "explorer.txt")
+    End Sub
+
+    Public Sub FoldersAndManualGoToExplorer()
+        ExplorerLeeren()
         Dim form = OpenValteNor()
         form.cmdProtokollordnerÖffnen.PerformClick()
         Check(Geoeffnet(1).SequenceEqual({Application.StartupPath & "\Protokoll"}), String.Join("|", Geoeffnet(1)))

@@ -155,8 +155,9 @@ Abschluss:
 
     Private Sub LlblWebsite_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llblDownloadlink.LinkClicked
         Try
-            ' Opens the link text with the default browser; failures are logged and shown.
-            Process.Start(Me.llblDownloadlink.Text)
+            ' Hands the link text to Explorer, which opens it in the default browser; failures are
+            ' logged and shown.
+            Process.Start("explorer.exe", """" & Me.llblDownloadlink.Text & """")
             Me.BringToFront()
         Catch Ex As Exception
             Meldung = "Fehler beim Versuch die Webadresse im Standard-Browser zu öffnen." & vbNewLine & Ex.Message
