@@ -8,6 +8,9 @@ Module TestsBueroPlus
     Const Kopf As String = "settlement-id	settlement-start-date	settlement-end-date	deposit-date	total-amount	currency	transaction-type	order-id	merchant-order-id	adjustment-id	shipment-id	marketplace-name	amount-type	amount-description	amount	fulfillment-id	posted-date	posted-date-time	order-item-code	merchant-order-item-id	merchant-adjustment-item-id	sku	quantity-purchased	promotion-id"
     Const Summe As String = "4711	01.12.2026	14.12.2026	15.12.2026	16,99	EUR"
     Const Verkauf As String = "4711						Order	302-1	M1		S1	amazon.de	ItemPrice	Principal	19,99	AFN	10.12.2026	10.12.2026 10:11:12 UTC				SKU1	1	"
+    ''' <summary>A second line item of the same order at the same price: same order, description and amount.</summary>
+    Const Verkauf2 As String = "4711						Order	302-1	M1		S1	amazon.de	ItemPrice	Principal	19,99	AFN	10.12.2026	10.12.2026 10:11:12 UTC				SKU2	1	"
+    Const OhneDatum As String = "4711						Order	303-1	M2		S2	amazon.de	ItemPrice	Principal	5,00	AFN	10.12.2026					SKU3	1	"
     Const Gebuehr As String = "4711						Order	302-1	M1		S1	amazon.de	ItemFees	Commission	-3,00	AFN	10.12.2026	10.12.2026 10:11:12 UTC				SKU1	1	P7"
 
     ''' <summary>Writes LORVINEX.ini through ValteNor's own IniSpeichern, as a user saves it.</summary>
@@ -45,17 +48,20 @@ Module TestsBueroPlus
 
     Public Sub BrivaliaBooksEachRowOnceWithoutLicence()
         SaveSettings("geheim")
-        Dim file = Settlement("x_settlement_1.txt", Kopf, Summe, Verkauf, Gebuehr)
+        Dim file = Settlement("x_settlement_1.txt", Kopf, Summe, Verkauf, Gebuehr, Verkauf2)
+        Settlement("z_settlement_3.txt", Kopf, Summe, OhneDatum)
 
         Dim text = RunBrivalia()
         CheckContains(text, "Anmeldedaten für büro+ wurden verwendet.")
         CheckContains(text, "Es wurde keine Lizenzdatei gefunden.")
         CheckContains(text, "Ohne gültige Lizenz wird die Datei nicht verschoben")
+        CheckContains(text, "Das Datum (posted-date-time) der Zeile: 303-1Principal5,00 kann nicht gelesen werden")
+        CheckContains(text, "Das Programm wird beendet.")
         Check(Not text.Contains("Problem beim Schließen (1b)") AndAlso Not text.Contains("Problem beim Schließen (1d)"), text)
         Check(IO.File.Exists(file), "file moved without licence")
 
         Dim rows = Buchungen()
-        Check(rows.Length = 2, rows.Length & " bookings")
+        Check(rows.Length = 3, rows.Length & " bookings")
         Dim v = rows(0)
         Check(CInt(v("HBk")) = 1 AndAlso CDate(v("BchDat")) = #12/10/2026# AndAlso CDbl(v("BET")) = 0, "HBk, BchDat or BET")
         Check(CStr(v("TXT")).StartsWith("keine Lizenz:Betrag wäre: 19,99" & vbCrLf & "OrderID: 302-1" & vbCrLf & "Merchant-Order-ID: M1" & vbCrLf & "Shipment-ID: S1" & vbCrLf & "Posted-Date-Time: 10.12.2026 10:11:12 UTC"), CStr(v("TXT")))
@@ -66,7 +72,7 @@ Module TestsBueroPlus
 
         text = RunBrivalia()
         CheckContains(text, "Diese Zeile gibt es bereits: 302-1Principal19,99")
-        Check(Buchungen().Length = 2, "booked twice")
+        Check(Buchungen().Length = 3, "booked twice")
     End Sub
 
     Public Sub BrivaliaMovesFileWithoutAmountDescriptionUnread()

@@ -61,6 +61,7 @@ Module mdlBrivaLia
         Dim Buchungsart As String = ""
         Dim EinlesenOK As Boolean = False
         Dim Buchungszeile As New Hashtable
+        Dim GleicheZeilen As New Hashtable
         Dim HausbankInt As Integer = 0
         Dim mystartinfo As New ProcessStartInfo
 
@@ -139,6 +140,7 @@ Module mdlBrivaLia
         For Dateiindex As Integer = 0 To UBound(DateiListe.ToArray)
             DateinameEingelesen = DateiListe.Item(Dateiindex).ToString
             Zeilenfehler = False
+            GleicheZeilen.Clear()
 
             ' The file pattern is checked again, case-insensitively, before anything is read.
             If Not DateinameEingelesen.ToLower.Contains("settlement") Then
@@ -210,9 +212,9 @@ Module mdlBrivaLia
 
                 Try
                     ' The duplicate key is order-id, amount-description and amount joined with no
-                    ' separator, e.g. "A1" & "Fee" & "-1,50" gives "A1Fee-1,50". Any later row
-                    ' with the same three values, in this file or another, maps to the same hash
-                    ' and is treated as already booked.
+                    ' separator, e.g. "A1" & "Fee" & "-1,50" gives "A1Fee-1,50". A row with the
+                    ' same three values in another file maps to the same hash and is treated as
+                    ' already booked; within one file, the repeats are counted below.
                     HashwertZeile = dr("order-id").ToString & dr("amount-description").ToString & dr("amount").ToString
                 Catch ex As Exception
                     HashwertZeile = ""
@@ -227,6 +229,15 @@ Module mdlBrivaLia
                     Protokoll.WriteEntry("Der Hashwert der Zeile konnte nicht ermittelt werden - diese Zeile wird übersprungen.", 999)
                     Zeilenfehler = True
                     GoTo NeueZeileL
+                End If
+
+                ' Equal rows of one file, e.g. two line items of one order at the same price,
+                ' are each booked: the second gets "#2" appended to its key, the third "#3".
+                If GleicheZeilen.Contains(HashwertZeile) Then
+                    GleicheZeilen(HashwertZeile) = CInt(GleicheZeilen(HashwertZeile)) + 1
+                    HashwertZeile &= "#" & GleicheZeilen(HashwertZeile).ToString
+                Else
+                    GleicheZeilen.Add(HashwertZeile, 1)
                 End If
 
                 ' 1. Den Hash der Bankbuchung ermitteln
@@ -290,9 +301,19 @@ Module mdlBrivaLia
                     ' time by formatting to a short date and parsing it back. Both steps use the
                     ' current culture, so a value with a time of day ends up as that date at
                     ' 00:00.
-                    Dim sDatum As Date = CType(dr("posted-date-time").ToString.Replace("UTC", ""), DateTime)
-                    sDatum = CType(sDatum.ToString("d"), DateTime)
-                    Buchungszeile.Add("BchDat", sDatum)
+                    ' A date that can't be read is a row error: the row is left out and the
+                    ' file stays for the next run.
+                    Try
+                        Dim sDatum As Date = CType(dr("posted-date-time").ToString.Replace("UTC", ""), DateTime)
+                        sDatum = CType(sDatum.ToString("d"), DateTime)
+                        Buchungszeile.Add("BchDat", sDatum)
+                    Catch ex As Exception
+                        Meldung = "Das Datum (posted-date-time) der Zeile: " & HashwertZeile & " kann nicht gelesen werden: " & ex.Message
+                        Protokoll.WriteErrorEntry(Meldung)
+                        Mailsenden(Meldung)
+                        Zeilenfehler = True
+                        GoTo NeueZeileL
+                    End Try
 
                     Meldung = ""
                     If dr.Item("order-id").ToString.Trim <> "" Then Meldung &= "OrderID: " & dr.Item("order-id").ToString & vbNewLine
@@ -351,6 +372,9 @@ Module mdlBrivaLia
                     Catch ex As Exception
                         ' A failed Post is cancelled so the dataset does not stay in append mode
                         ' for the next row. The file is marked as incomplete so it is not moved.
+                        Meldung = "Fehler beim Buchen der Zeile: " & HashwertZeile & " in BankKontoAuszuege: " & ex.Message
+                        Protokoll.WriteErrorEntry(Meldung)
+                        Mailsenden(Meldung)
                         Zeilenfehler = True
                         BPBankKontoAuszuege.Cancel()
                         GoTo NeueZeileL
