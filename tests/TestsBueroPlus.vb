@@ -24,6 +24,8 @@ Module TestsBueroPlus
         form.txtOrdnerArchiv.Text = Ordner("archiv")
         form.ComboHausbank.Enabled = True
         form.ComboHausbank.Text = bankwahl
+        ' 31 other types come first, so the two that the bookings use stand beyond key 30.
+        For i = 1 To 31 : form.DGVBuchungstypen.Rows.Add("Typ" & i, "0", "") : Next
         form.DGVBuchungstypen.Rows.Add("Principal", "8400", "VKPreis")
         form.DGVBuchungstypen.Rows.Add("Commission", "0", "Provision")
         CloseValteNor(form)

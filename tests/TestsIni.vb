@@ -42,6 +42,14 @@ Module TestsIni
         For Each key In {"2", "5", "7", "30"}
             Check(ini.INIRead(IniPfad, "BUCHUNGSTYP", key, "leer") = "", "key " & key & " not cleared")
         Next
+
+        ' More than 31 types, as an import adds them: all come back at the next start.
+        form = OpenValteNor()
+        For i = 2 To 33 : form.DGVBuchungstypen.Rows.Add("Typ" & i, "0", "") : Next
+        CloseValteNor(form)
+        form = OpenValteNor()
+        Check(form.DGVBuchungstypen.Rows.Count = 34 AndAlso CStr(form.DGVBuchungstypen.Rows(33).Cells(0).Value) = "Typ33", form.DGVBuchungstypen.Rows.Count & " types after restart")
+        CloseValteNor(form)
     End Sub
 
     Public Sub BankNumberIsWrittenOnlyAfterTestWithNumericChoice()

@@ -99,6 +99,24 @@ Module TestsServers
         Finally
             p.Kill()
         End Try
+
+        ' A newer version whose change log can't be loaded: the dialog says so.
+        ValteNor.mdlAllgemein_Mini.Protokoll = New ValteNor.mdlAllgemein_Mini.Protokolldatei(Path.Combine(Arbeit, "log.txt"))
+        ValteNor.Updatecheck = New ValteNor.mdlCheckForUpdates.UpdateCheck_Struct With {.CheckforFull = True,
+            .URL_PHP_FULL = PhpAdresse, .ChangeURLPath = New Uri(Path.Combine(Arbeit, "fehlt.txt")).AbsoluteUri, .CurrentFullVersion = 1002}
+        Dim text = ""
+        p = UpdateServer("V:1003 Neue Funktion")
+        Try
+            Using dialog As New ValteNor.FrmCheckforUpdates
+                Dialogs(Sub() dialog.ShowDialog(), Sub(f)
+                                                      text = CType(f, ValteNor.FrmCheckforUpdates).txtChange.Text
+                                                      f.Close()
+                                                  End Sub)
+            End Using
+        Finally
+            p.Kill()
+        End Try
+        CheckContains(text, "Die Datei mit den aktuellen Versionsänderungen kann nicht geladen werden.")
     End Sub
 
     ''' <summary>A real SMTP server (Debian's aiosmtpd) that drops each mail into maildir/new.</summary>

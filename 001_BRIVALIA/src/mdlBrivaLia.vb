@@ -496,10 +496,12 @@ EndeB:
 
         Dim Eintrag As String = ""
         Dim BuchungstypListe() As String
-        ' BUCHUNGSTYP entries 0 to 30 are read. Gaps are allowed because an empty entry is just
+        ' BUCHUNGSTYP entries 0 to 30 are read, and from 31 on the entries up to the first empty
+        ' one, as ValteNor writes them. Gaps up to 30 are allowed because an empty entry is just
         ' skipped.
-        For l As Integer = 0 To 30
+        For l As Integer = 0 To Integer.MaxValue - 1
             Eintrag = INIAccess.INIRead(DateipfadName, "BUCHUNGSTYP", l.ToString, "").Trim
+            If Eintrag = "" AndAlso l > 30 Then Exit For
             If Eintrag = "" Then
                 GoTo NurAufundAblesenL
             End If
@@ -540,7 +542,7 @@ NurAufundAblesenL:
         If Not EmailNotice_Hard_Error Then Return "OK"
 
 
-        SMTPErrormessage = SendSMTPeMail(SMTPEmpfaenger, SMTPAbsender, ProgList_Const, Mailtext, SMTPServer, 1, Nothing, SMTPAuthUserName, SMTPAuthPassword, CInt(SMTPPort), "")
+        SMTPErrormessage = SendSMTPeMail(SMTPEmpfaenger, SMTPAbsender, ProgList_Const, Mailtext, SMTPServer, 1, Nothing, SMTPAuthUserName, SMTPAuthPassword, IntegerNotDBNull(SMTPPort, 25), "")
 
 
         If SMTPErrormessage <> KeinFehler Then Protokoll.WriteErrorEntry(SMTPErrormessage)

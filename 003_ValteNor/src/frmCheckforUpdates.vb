@@ -26,6 +26,7 @@ Partial Public Class FrmCheckforUpdates
         If Updatecheck.CheckforBeta = False And Updatecheck.CheckforFull = False Then
             System.Windows.Forms.Cursor.Current = Cursors.Default
             Me.DialogResult = Windows.Forms.DialogResult.No
+            web.Dispose()
             Me.Close()
             Return
         End If
@@ -42,7 +43,7 @@ Partial Public Class FrmCheckforUpdates
                     Meldung = "Die Datei mit den aktuellen Versionsänderungen kann nicht geladen werden."
                     Meldung &= vbNewLine & e_alt.Message
                     Protokoll.WriteEntry("frmCheckForUpdates: " & Meldung, 999)
-                    Me.txtChange.Text = Meldung
+                    Result = Meldung
                     GoTo Abschluss
                 End Try
             End If
@@ -67,7 +68,7 @@ Partial Public Class FrmCheckforUpdates
                         Meldung = "Die Datei mit den aktuellen Versionsänderungen kann nicht geladen werden."
                         Meldung &= vbNewLine & e_alt.Message
                         Protokoll.WriteEntry("frmCheckForUpdates: " & Meldung, 999)
-                        Me.txtChange.Text = Meldung
+                        Result = Meldung
                         GoTo Abschluss
                     End Try
                 End If
@@ -117,8 +118,9 @@ Partial Public Class FrmCheckforUpdates
 
         End If
 
-' Also reached when a change log download fails.
+' Also reached when a change log download fails; the text then shows that failure.
 Abschluss:
+        web.Dispose()
         System.Windows.Forms.Cursor.Current = Cursors.Default
 
         ' Silent callers get only the dialog result: Yes if an update was found, No otherwise.

@@ -136,6 +136,8 @@ Public Class frmHauptform
             BPMandant_BnkVb.First()
 
             'jetzt die Bankverbindungen aufzählen...
+            ' A repeated test lists them anew.
+            Me.ComboHausbank.Items.Clear()
 
             While BPMandant_BnkVb.Eof = False
                 ' Items read as "Nr - BkKuBez", for example "3 - Hausbank". Both the auto-select
@@ -370,8 +372,9 @@ Ende:
     End Sub
 
     ''' <summary>
-    ''' Recipient, port and sender must be filled in, but the server name is not checked. The
-    ''' settings are saved before sending, so what was tested is also what ends up in the INI.
+    ''' Recipient, port and sender must be filled in, but the server name is not checked; a port
+    ''' that is not a number is taken as 25. The settings are saved before sending, so what was
+    ''' tested is also what ends up in the INI.
     ''' </summary>
     Private Sub cmdSMTPTest_Click(sender As Object, e As EventArgs) Handles cmdSMTPTest.Click
         Dim erg As String = ""
@@ -397,7 +400,7 @@ Ende:
         End If
         IniSpeichern()
         Cursor = Cursors.WaitCursor
-        erg = SendSMTPeMail(txtSMTPEmpfaenger.Text, txtSMTPAbsender.Text, "Testnachricht von ValteNor", "Testnachricht von ValteNor", txtSMTPServer.Text, 1, Nothing, txtSMTPAuthUserName.Text, txtSMTPAuthPassword.Text, CInt(txtSMTPPort.Text), "")
+        erg = SendSMTPeMail(txtSMTPEmpfaenger.Text, txtSMTPAbsender.Text, "Testnachricht von ValteNor", "Testnachricht von ValteNor", txtSMTPServer.Text, 1, Nothing, txtSMTPAuthUserName.Text, txtSMTPAuthPassword.Text, IntegerNotDBNull(txtSMTPPort.Text, 25), "")
         Cursor = Cursors.Default
         Protokoll.WriteEntryProcedure(erg, 999)
         MessageBox.Show(erg, "Mailversand...", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
@@ -425,9 +428,10 @@ Ende:
 #Region "AZ Buchungstypen"
 
     ''' <summary>
-    ''' Reads keys 0 to 30 of section BUCHUNGSTYP, so at most 31 booking types. Each value is
-    ''' "Typ,Konto[,Beschreibung]". Empty keys are skipped, and values without a comma are logged
-    ''' and skipped.
+    ''' Reads keys 0 to 30 of section BUCHUNGSTYP, and from key 31 on the keys up to the first
+    ''' empty one, as Buchungstypen_aus_DGV_in_ini_schreiben writes them. Each value is
+    ''' "Typ,Konto[,Beschreibung]". Empty keys up to 30 are skipped, and values without a comma
+    ''' are logged and skipped.
     ''' </summary>
     Sub Buchungstypen_aus_Ini_in_DGV_einlesen()
         Dim ini As New INIAccess
@@ -436,8 +440,9 @@ Ende:
 
         IniPath = Application.StartupPath & "\LORVINEX.ini"
         DGVBuchungstypen.Rows.Clear()
-        For Index As Integer = 0 To 30
+        For Index As Integer = 0 To Integer.MaxValue - 1
             erg = ini.INIRead(IniPath, "BUCHUNGSTYP", Index.ToString, "").Trim
+            If erg = "" AndAlso Index > 30 Then Exit For
             If erg = "" Then Continue For 'nur weitermachen, wenn nicht leer
             If InStr(erg, ",") = 0 Then
                 Protokoll.WriteErrorEntry("Es wurde ein Buchungstyp eingelesen, der nicht das richtige Format mit Typ Komma Konto hat: " & erg & " dieser Buchungstyp wird übersprungen.")
@@ -466,8 +471,8 @@ Ende:
     End Sub
 
     ''' <summary>
-    ''' All 31 keys the reader knows are cleared first, so fewer rows than before leave no stale
-    ''' entries behind.
+    ''' Keys 0 to 31, or up to the key after the last row, are cleared first, so fewer rows than
+    ''' before leave no stale entries behind, and the reader stops after the last row.
     ''' </summary>
     Sub Buchungstypen_aus_DGV_in_ini_schreiben()
         Dim ini As New INIAccess
@@ -477,7 +482,7 @@ Ende:
 
         IniPath = Application.StartupPath & "\LORVINEX.ini"
         Index = 0
-        For Index = 0 To 30
+        For Index = 0 To Math.Max(31, DGVBuchungstypen.Rows.Count)
             ini.INIWrite(IniPath, "BUCHUNGSTYP", Index.ToString, "")
         Next
         For Index = 0 To DGVBuchungstypen.Rows.Count - 1

@@ -338,6 +338,7 @@ Module mdlAllgemein_Mini
 
         ' Disposing the message also releases the attachment files.
         mymail.Dispose()
+        SMTPClient.Dispose()
         SMTPClient = Nothing
 
         Return eMessage
@@ -481,7 +482,8 @@ Module mdlAllgemein_Mini
         Catch ex As Exception
             GetAllFilenamesInPath = False
 
-            If Err.LastDllError = 53 Then
+            ' 0x80070035 is the Windows error 53: the network path was not found.
+            If ex.HResult = &H80070035 Then
                 Meldung = "Die Verbindung zu dem Ordner " & vbCrLf & path & vbCrLf & " kann nicht hergestellt werden." & vbCrLf
                 Meldung &= "Die Routine wird abgebrochen."
                 Protokoll.WriteEntry("mdlAllgemein GetAllFilenamesinPath: " & Meldung)

@@ -112,6 +112,7 @@ Module mdlBPNext_Mini
             Meldung = "Modul: BPgetKundendaten: Bei dem Versuch die Kundendaten aus " & BPProgrammversion & " zu ermitteln ist ein Fehler aufgetreten: " & vbCrLf
             Meldung = Meldung & ex.Message
             If Not IsNothing(Protokoll) Then Protokoll.WriteErrorEntry(Meldung)
+            Runtime.InteropServices.Marshal.ReleaseComObject(BPKundendatenapp)
             If Not IsNothing(BPKundendatenapp) Then BPKundendatenapp = Nothing
             Return Meldung
         End Try
@@ -121,6 +122,8 @@ Module mdlBPNext_Mini
         Catch ex As Exception
             Meldung = "Modul: BPgetKundendaten: Ein Fehler ist aufgetreten bei BPKundendatenapp.GetKundendaten" & vbCrLf & ex.Message
             If Not IsNothing(Protokoll) Then Protokoll.WriteErrorEntry(Meldung)
+            Try : BPKundendatenapp.LogOff() : Catch : End Try
+            Runtime.InteropServices.Marshal.ReleaseComObject(BPKundendatenapp)
             If Not IsNothing(BPKundendatenapp) Then BPKundendatenapp = Nothing
             Return Meldung
         End Try
@@ -129,10 +132,14 @@ Module mdlBPNext_Mini
         Catch ex As Exception
             Meldung = "Modul: BPgetKundendaten: Ein Fehler ist aufgetreten bei BPKundendatenapp.GetVersion" & vbCrLf & ex.Message
             If Not IsNothing(Protokoll) Then Protokoll.WriteEntry("BPgetKundendaten: " & Meldung, 999)
+            Try : BPKundendatenapp.LogOff() : Catch : End Try
+            Runtime.InteropServices.Marshal.ReleaseComObject(BPKundendatenapp)
             If Not IsNothing(BPKundendatenapp) Then BPKundendatenapp = Nothing
             Return Meldung
         End Try
 
+        ' The session that Init opened is closed before the object is released.
+        Try : BPKundendatenapp.LogOff() : Catch : End Try
         Try
             GC.Collect()
             GC.WaitForPendingFinalizers()
@@ -157,6 +164,9 @@ Module mdlBPNext_Mini
         Dim BPEx As Exception
 
         Try
+            ' The application object of an earlier login, or the one made when the module loaded,
+            ' is released before it is replaced.
+            BPAPP_ComObject_loeschen(False)
             BPApp = New BpNT.Application()
         Catch ex As Exception
             Meldung = "Bei dem Versuch eine Ammeldung an " & BPProgrammversion & " herzustellen ist ein Fehler aufgetreten: " & vbCrLf
@@ -212,6 +222,9 @@ Module mdlBPNext_Mini
             Catch ex2 As Exception
             End Try
 
+            ' Init has logged in, so the session is closed here: BP_ist_initialisiert is not yet
+            ' set for BPAPP_ComObject_loeschen to do it.
+            Try : BPApp.LogOff() : Catch : End Try
             BPAPP_ComObject_loeschen()
             Return Meldung
         End Try

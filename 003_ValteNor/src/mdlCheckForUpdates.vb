@@ -20,24 +20,25 @@ Module mdlCheckForUpdates
     ''' </summary>
     Public Function CheckForUpdate(ByVal sUrl As String, ByVal AktuelleVersion As Integer) As Boolean
 
-        Dim web As New WebClient()
         Dim DLData As String
 
         ' Appends with "?", so sUrl must not already carry a query string. Version 1002 gives
         ' LORVINEX.php?prgversion=1002.
         sUrl &= "?prgversion=" & AktuelleVersion.ToString
 
-        Try
-            DLData = Encoding.UTF8.GetString(web.DownloadData(sUrl))
-            If DLData = "Kein Update vorhanden" Then
+        Using web As New WebClient()
+            Try
+                DLData = Encoding.UTF8.GetString(web.DownloadData(sUrl))
+                If DLData = "Kein Update vorhanden" Then
+                    Return False
+                Else
+                    Return True
+                End If
+            Catch ex As Exception
+                Protokoll.WriteEntry("CheckForUpdate: " & ex.Message & vbNewLine & sUrl, 999)
                 Return False
-            Else
-                Return True
-            End If
-        Catch ex As Exception
-            Protokoll.WriteEntry("CheckForUpdate: " & ex.Message & vbNewLine & sUrl, 999)
-            Return False
-        End Try
+            End Try
+        End Using
 
     End Function
 
