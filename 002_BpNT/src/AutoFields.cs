@@ -10,7 +10,7 @@ namespace BpNT
     /// </summary>
     [ComImportAttribute()]
     [GuidAttribute("85DB61F1-058D-49C7-BC4D-87C1EBD66353")]
-    [TypeLibTypeAttribute(((short)(4160)))]
+    [TypeLibTypeAttribute(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IAutoField3 : IAutoField {
         
         #region Property Definition

@@ -246,7 +246,7 @@ namespace BpNT
             get;
         }
         [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler, CustomMarshalers, Version=2.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a")]
-        [MethodImpl(MethodImplOptions.InternalCall), DispId(-4), TypeLibFunc(((short)(1)))]
+        [MethodImpl(MethodImplOptions.InternalCall), DispId(-4), TypeLibFunc(TypeLibFuncFlags.FRestricted)]
         new IEnumerator GetEnumerator();
         [SpecialName]
         [MethodImpl(MethodImplOptions.InternalCall), DispId(2)]

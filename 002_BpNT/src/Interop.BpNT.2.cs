@@ -292,11 +292,11 @@ namespace BpNT
     public class AutoDataSetInfosClass : IAutoDataSetInfos, AutoDataSetInfos, IEnumerable {
         
         /// <summary>
-        /// DispId -4 is the standard member that yields a new enumerator. TypeLibFunc flag 1 marks
+        /// DispId -4 is the standard member that yields a new enumerator. FRestricted marks
         /// it restricted, which hides it from scripting browsers. The custom marshaler wraps the
         /// returned IEnumVARIANT as an IEnumerator, which makes foreach work.
         /// </summary>
-        [TypeLibFunc(((short)(1)))]
+        [TypeLibFunc(TypeLibFuncFlags.FRestricted)]
         [DispId(-4)]
         [return: MarshalAs(UnmanagedType.CustomMarshaler, MarshalType="System.Runtime.InteropServices.CustomMarshalers.EnumeratorToEnumVariantMarshaler" +
             ", CustomMarshalers, Version=2.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d" +

@@ -8,7 +8,7 @@ namespace BpNT {
     
     
     /// <summary>
-    /// TypeLibType 4160 is FDual plus FDispatchable, so callers can bind through the vtable or
+    /// FDual plus FDispatchable means callers can bind through the vtable or
     /// through IDispatch. For a ComImport interface the vtable slots come from this interface's own
     /// members in declaration order. Inherited .NET members are not laid out again, which is why
     /// base members are repeated here. Reordering, inserting or removing a member shifts every
@@ -16,7 +16,7 @@ namespace BpNT {
     /// </summary>
     [ComImportAttribute()]
     [GuidAttribute("ADECF363-A428-4719-A331-B8D215F5D31A")]
-    [TypeLibTypeAttribute(((short)(4160)))]
+    [TypeLibTypeAttribute(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IAutoField4 : BpNT.IAutoField3 {
         
         #region Property Definition
@@ -340,7 +340,7 @@ namespace BpNT {
     /// </summary>
     [ComImportAttribute()]
     [GuidAttribute("0A813F89-8ADF-43B4-82AB-32798564292A")]
-    [TypeLibTypeAttribute(((short)(4160)))]
+    [TypeLibTypeAttribute(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IAutoField5 : IAutoField4 {
         
         #region Method Definition
@@ -392,7 +392,7 @@ namespace BpNT {
     /// </summary>
     [ComImportAttribute()]
     [GuidAttribute("DEED36CC-2EB5-11D3-BA03-004005232B30")]
-    [TypeLibTypeAttribute(((short)(4160)))]
+    [TypeLibTypeAttribute(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IAutoFieldInfo : BpNT.IAutoBase {
         
         #region Property Definition
@@ -515,7 +515,7 @@ namespace BpNT {
     
     [ComImportAttribute()]
     [GuidAttribute("DEED36D0-2EB5-11D3-BA03-004005232B30")]
-    [TypeLibTypeAttribute(((short)(4160)))]
+    [TypeLibTypeAttribute(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IAutoFieldInfos : BpNT.IAutoBase, System.Collections.IEnumerable {
         
         #region Method Definition
@@ -530,14 +530,14 @@ namespace BpNT {
             ", PublicKeyToken=b03f5f7f11d50a3a")]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [DispIdAttribute(-4)]
-        [TypeLibFuncAttribute(((short)(1)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FRestricted)]
         new System.Collections.IEnumerator GetEnumerator() ;
         #endregion
     }
     
     [ComImportAttribute()]
     [GuidAttribute("E82DA380-AEBA-11D2-B965-004005232B30")]
-    [TypeLibTypeAttribute(((short)(4160)))]
+    [TypeLibTypeAttribute(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IAutoFields : IAutoBase, System.Collections.IEnumerable {
         
         #region Property Definition
@@ -565,7 +565,7 @@ namespace BpNT {
             ", PublicKeyToken=b03f5f7f11d50a3a")]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [DispIdAttribute(-4)]
-        [TypeLibFuncAttribute(((short)(1)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FRestricted)]
         new System.Collections.IEnumerator GetEnumerator() ;
         #endregion
     }
@@ -576,7 +576,7 @@ namespace BpNT {
     /// </summary>
     [ComImportAttribute()]
     [GuidAttribute("E9B55431-59A1-11D5-B08B-00C026283F7F")]
-    [TypeLibTypeAttribute(((short)(4160)))]
+    [TypeLibTypeAttribute(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IAutoImage : BpNT.IAutoBase {
         
         #region Method Definition
@@ -644,7 +644,7 @@ namespace BpNT {
     
     [ComImportAttribute()]
     [GuidAttribute("20319AA0-A702-11D2-B95E-004005232B30")]
-    [TypeLibTypeAttribute(((short)(4160)))]
+    [TypeLibTypeAttribute(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IAutoIndex : BpNT.IAutoBase {
         
         #region Method Definition
@@ -659,7 +659,7 @@ namespace BpNT {
     
     [ComImportAttribute()]
     [GuidAttribute("DEED36E0-2EB5-11D3-BA03-004005232B30")]
-    [TypeLibTypeAttribute(((short)(4160)))]
+    [TypeLibTypeAttribute(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IAutoIndexFieldInfos : BpNT.IAutoBase, System.Collections.IEnumerable {
         
         #region Method Definition
@@ -672,14 +672,14 @@ namespace BpNT {
             ", PublicKeyToken=b03f5f7f11d50a3a")]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [DispIdAttribute(-4)]
-        [TypeLibFuncAttribute(((short)(1)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FRestricted)]
         new System.Collections.IEnumerator GetEnumerator() ;
         #endregion
     }
     
     [ComImportAttribute()]
     [GuidAttribute("E82DA389-AEBA-11D2-B965-004005232B30")]
-    [TypeLibTypeAttribute(((short)(4160)))]
+    [TypeLibTypeAttribute(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IAutoIndexFields : BpNT.IAutoBase, System.Collections.IEnumerable {
         
         #region Method Definition
@@ -692,14 +692,14 @@ namespace BpNT {
             ", PublicKeyToken=b03f5f7f11d50a3a")]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [DispIdAttribute(-4)]
-        [TypeLibFuncAttribute(((short)(1)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FRestricted)]
         new System.Collections.IEnumerator GetEnumerator() ;
         #endregion
     }
     
     [ComImportAttribute()]
     [GuidAttribute("DEED36DC-2EB5-11D3-BA03-004005232B30")]
-    [TypeLibTypeAttribute(((short)(4160)))]
+    [TypeLibTypeAttribute(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IAutoIndexInfos : BpNT.IAutoBase, System.Collections.IEnumerable {
         
         #region Method Definition
@@ -712,14 +712,14 @@ namespace BpNT {
             ", PublicKeyToken=b03f5f7f11d50a3a")]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [DispIdAttribute(-4)]
-        [TypeLibFuncAttribute(((short)(1)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FRestricted)]
         new System.Collections.IEnumerator GetEnumerator() ;
         #endregion
     }
     
     [ComImportAttribute()]
     [GuidAttribute("E82DA385-AEBA-11D2-B965-004005232B30")]
-    [TypeLibTypeAttribute(((short)(4160)))]
+    [TypeLibTypeAttribute(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
     public interface IAutoIndices : BpNT.IAutoBase, System.Collections.IEnumerable {
         
         #region Property Definition
@@ -746,7 +746,7 @@ namespace BpNT {
             ", PublicKeyToken=b03f5f7f11d50a3a")]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [DispIdAttribute(-4)]
-        [TypeLibFuncAttribute(((short)(1)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FRestricted)]
         new System.Collections.IEnumerator GetEnumerator() ;
         #endregion
     }

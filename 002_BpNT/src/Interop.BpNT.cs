@@ -14,7 +14,7 @@ namespace BpNT
 	/// </summary>
 	[ComImport]
 	[Guid("50FA36A7-BBBA-45EB-9EF4-5C4A894DA4A1")]
-	[ClassInterface((short)0)]
+	[ClassInterface(ClassInterfaceType.None)]
 	public class AutoAppObjectClass : IAutoAppObject9, AutoAppObject, IAutoAppObject, IAutoAppObject2, IAutoAppObject3, IAutoAppObject4, IAutoAppObject5, IAutoAppObject6, IAutoAppObject7, IAutoAppObject8
 	{
 		/// <summary>

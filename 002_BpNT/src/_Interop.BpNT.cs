@@ -253,7 +253,7 @@ namespace BpNT
 	/// UUID: {5B6E896E-525A-4F26-9243-E54FF8F125F8}
 	/// </summary>
 	[ComImport, Guid("5B6E896E-525A-4F26-9243-E54FF8F125F8")]
-	[TypeLibType((short)0x1040)]
+	[TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
 	public interface IAutoWandeln : IAutoBase
 	{
 		[DispId(1000)]
@@ -279,7 +279,7 @@ namespace BpNT
 	/// UUID: {515B8AAB-85DF-4DF9-BF8E-F387B96E8869}
 	/// </summary>
 	[Guid("515B8AAB-85DF-4DF9-BF8E-F387B96E8869")]
-	[ComImport, TypeLibType((short)0x1040)]
+	[ComImport, TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
 	public interface IAutoWandeln2 : IAutoWandeln
 	{
 		/// <summary>
@@ -305,7 +305,7 @@ namespace BpNT
 	/// UUID: {A8699D65-F11B-4C0D-976D-887BEEBA85AA}
 	/// </summary>
 	[ComImport, Guid("A8699D65-F11B-4C0D-976D-887BEEBA85AA")]
-	[TypeLibType((short)0x1040)]
+	[TypeLibType(TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
 	public interface IBpException : IAutoBase
 	{
 		/// <summary>
@@ -321,7 +321,7 @@ namespace BpNT
 	/// Schnittstelle TableCollection Object
 	/// UUID: {13DE8FC2-B37C-4A5D-8314-5AD1565D76B3}
 	/// </summary>
-	[ComImport, TypeLibType((short)0x1050), Guid("13DE8FC2-B37C-4A5D-8314-5AD1565D76B3")]
+	[ComImport, TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable), Guid("13DE8FC2-B37C-4A5D-8314-5AD1565D76B3")]
 	public interface ITableCollection : IAutoBase
 	{
 		[DispId(1000)]
@@ -335,7 +335,7 @@ namespace BpNT
 		/// not list them even though they can still be called.
 		/// </summary>
 		[DispId(2)]
-		int Count {[TypeLibFunc((short)FUNCFLAGS.FUNCFLAG_FHIDDEN), DispId(2), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get;}
+		int Count {[TypeLibFunc(TypeLibFuncFlags.FHidden), DispId(2), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] get;}
 
 		/// <summary>
 		/// DataSet is marshalled as a VARIANT, so the collection may be indexed by number or by
@@ -343,10 +343,10 @@ namespace BpNT
 		/// </summary>
 		[DispId(3)]
 		[IndexerName("DataSet")]
-		object this[[MarshalAs(UnmanagedType.Struct), In] object DataSet] {[DispId(3), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc((short)(FUNCFLAGS.FUNCFLAG_FHIDDEN | FUNCFLAGS.FUNCFLAG_FDEFAULTCOLLELEM))] [return: MarshalAs(UnmanagedType.Struct)] get;}
+		object this[[MarshalAs(UnmanagedType.Struct), In] object DataSet] {[DispId(3), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc(TypeLibFuncFlags.FHidden | TypeLibFuncFlags.FDefaultCollelem)] [return: MarshalAs(UnmanagedType.Struct)] get;}
 
 		[DispId(4)]
-		string DataSetList {[DispId(4), TypeLibFunc((short)FUNCFLAGS.FUNCFLAG_FHIDDEN), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] [return: MarshalAs(UnmanagedType.BStr)] get;}
+		string DataSetList {[DispId(4), TypeLibFunc(TypeLibFuncFlags.FHidden), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)] [return: MarshalAs(UnmanagedType.BStr)] get;}
 
 	}
 
@@ -355,7 +355,7 @@ namespace BpNT
 	/// UUID: {5DC59D89-D21A-42D4-8B39-163DC79A490D}
 	/// </summary>
 	[Guid("5DC59D89-D21A-42D4-8B39-163DC79A490D")]
-	[TypeLibType((short)4176)]
+	[TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FDispatchable)]
 	[ComImport]
 	public interface IZusatzVars : IAutoBase
 	{
@@ -385,12 +385,12 @@ namespace BpNT
 		{
 			[DispId(2)]
 			[return: MarshalAs(UnmanagedType.Struct)]
-			[TypeLibFunc((short)FUNCFLAGS.FUNCFLAG_FHIDDEN)]
+			[TypeLibFunc(TypeLibFuncFlags.FHidden)]
 			[MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
 			get;
 			[DispId(2)]
 			[MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
-			[TypeLibFunc((short)FUNCFLAGS.FUNCFLAG_FHIDDEN)]
+			[TypeLibFunc(TypeLibFuncFlags.FHidden)]
 			[param: In]
 			[param: MarshalAs(UnmanagedType.Struct)]
 			set;
@@ -402,10 +402,10 @@ namespace BpNT
 		/// </summary>
 		[DispId(3)]
 		[MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
-		[TypeLibFunc((short)FUNCFLAGS.FUNCFLAG_FHIDDEN)]
+		[TypeLibFunc(TypeLibFuncFlags.FHidden)]
 		void Edit();
 
-		[TypeLibFunc((short)FUNCFLAGS.FUNCFLAG_FHIDDEN)]
+		[TypeLibFunc(TypeLibFuncFlags.FHidden)]
 		[MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
 		[DispId(4)]
 		void Post();
@@ -413,7 +413,7 @@ namespace BpNT
 		[DispId(1)]
 		int Count {
 			[DispId(1)]
-			[TypeLibFunc((short)FUNCFLAGS.FUNCFLAG_FHIDDEN)]
+			[TypeLibFunc(TypeLibFuncFlags.FHidden)]
 			[MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
 			get;
 		}
