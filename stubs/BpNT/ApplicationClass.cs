@@ -1,5 +1,5 @@
 // büro+ stand-in: a plain replacement for the application object of the büro+ COM server, which
-// is not to be had here. It takes the place of 002_BpNT/src/ApplicationClass.cs in the
+// is not to be had here. It takes the place of BpNT/ApplicationClass.cs in the
 // Interop.BpNT.dll that stubs/BpNT builds, and serves only the members the programs call: login,
 // customer data, the table descriptions "Mandant" and "BankKontoAuszuege", and their datasets.
 // Its data is BpNT.Daten.xml beside the dll, read at login and written at every Post.

@@ -1,6 +1,6 @@
 /*
  * Stand-in for the two INI functions of the Windows kernel32.dll that INIAccess
- * (003_ValteNor/src/mdlAllgemein_Mini.vb) declares. Mono loads it as libkernel32.so from the
+ * (ValteNor/mdlAllgemein_Mini.vb) declares. Mono loads it as libkernel32.so from the
  * programs' folder and passes the VB "ByVal ... As String" parameters as UTF-8 char*, the
  * return buffer included; the caller cuts that buffer by the returned count, so the count is in
  * characters. Sections and keys match regardless of case, as on Windows. Paths arrive as
