@@ -57,7 +57,7 @@ Module mdlBrivaLia
         Dim Hashwert As String = ""
         Dim HashwertZeile As String = ""
         Dim FehlerAnzeige As String = ""
-        Dim DateiNeuVorhadnen_1 As String = ""
+        Dim ArchivDateiname As String = ""
         Dim Buchungsart As String = ""
         Dim EinlesenOK As Boolean = False
         Dim Buchungszeile As New Hashtable
@@ -156,7 +156,7 @@ Module mdlBrivaLia
             End If
 
             ' The path relies on the trailing backslash added to OrdnerArchiv above.
-            DateiNeuVorhadnen_1 = OrdnerArchiv & System.IO.Path.GetFileName(DateinameEingelesen)
+            ArchivDateiname = OrdnerArchiv & System.IO.Path.GetFileName(DateinameEingelesen)
             AmazonTable = CSV_to_DataTable(DateinameEingelesen, Chr(9), 0, 2)
             ' A table that cannot be read ends the whole run, not just this file. Later files in
             ' the list are not processed.
@@ -184,16 +184,16 @@ Module mdlBrivaLia
                 Protokoll.WriteEntry(Meldung, 999)
                 Try
                     ' Same as for archiving: the target must not exist for File.Move to succeed.
-                    If System.IO.File.Exists(DateiNeuVorhadnen_1) Then System.IO.File.Delete(DateiNeuVorhadnen_1)
+                    If System.IO.File.Exists(ArchivDateiname) Then System.IO.File.Delete(ArchivDateiname)
                 Catch ex As Exception
-                    Meldung = "Es gab einen Fehler die Datei: " & DateiNeuVorhadnen_1 & " im Zielordner zu löschen." & ex.Message
+                    Meldung = "Es gab einen Fehler die Datei: " & ArchivDateiname & " im Zielordner zu löschen." & ex.Message
                     Protokoll.WriteErrorEntry(Meldung)
                     Mailsenden(Meldung)
                 End Try
                 Try
-                    System.IO.File.Move(DateinameEingelesen, DateiNeuVorhadnen_1)
+                    System.IO.File.Move(DateinameEingelesen, ArchivDateiname)
                 Catch ex As Exception
-                    Meldung = "Es gab einen Fehler beim Versuch die Datei: " & DateinameEingelesen & " nach: " & DateiNeuVorhadnen_1 & " zu verschieben: " & ex.Message
+                    Meldung = "Es gab einen Fehler beim Versuch die Datei: " & DateinameEingelesen & " nach: " & ArchivDateiname & " zu verschieben: " & ex.Message
                     Protokoll.WriteErrorEntry(Meldung)
                     Mailsenden(Meldung)
                 End Try
@@ -391,23 +391,23 @@ NeueZeileL:
                     Try
                         ' File.Move fails if the target exists, so an earlier archived copy with
                         ' the same name is deleted first.
-                        If System.IO.File.Exists(DateiNeuVorhadnen_1) Then System.IO.File.Delete(DateiNeuVorhadnen_1)
+                        If System.IO.File.Exists(ArchivDateiname) Then System.IO.File.Delete(ArchivDateiname)
                     Catch ex As Exception
-                        Meldung = "Es gab einen Fehler die Datei: " & DateiNeuVorhadnen_1 & " im Zielordner zu löschen." & ex.Message
+                        Meldung = "Es gab einen Fehler die Datei: " & ArchivDateiname & " im Zielordner zu löschen." & ex.Message
                         Protokoll.WriteErrorEntry(Meldung)
                         Mailsenden(Meldung)
                     End Try
                     Try
-                        System.IO.File.Move(DateinameEingelesen, DateiNeuVorhadnen_1)
-                        Meldung = "Die Datei wurde fehlerfrei eingelesen und wurde nun umkopiert: " & DateiNeuVorhadnen_1
+                        System.IO.File.Move(DateinameEingelesen, ArchivDateiname)
+                        Meldung = "Die Datei wurde fehlerfrei eingelesen und wurde nun umkopiert: " & ArchivDateiname
                         Protokoll.WriteEntry(Meldung, 999)
                     Catch ex As Exception
-                        Meldung = "Es gab einen Fehler beim Versuch die Datei: " & DateinameEingelesen & " nach: " & DateiNeuVorhadnen_1 & " zu verschieben: " & ex.Message & vbNewLine & "Die Datei wurde aber korrekt eingelesen."
+                        Meldung = "Es gab einen Fehler beim Versuch die Datei: " & DateinameEingelesen & " nach: " & ArchivDateiname & " zu verschieben: " & ex.Message & vbNewLine & "Die Datei wurde aber korrekt eingelesen."
                         Protokoll.WriteErrorEntry(Meldung)
                         Mailsenden(Meldung)
                     End Try
                 Else
-                    Meldung = "Ohne gültige Lizenz wird die Datei nicht verschoben: " & DateinameEingelesen & " verschieben nach: " & DateiNeuVorhadnen_1
+                    Meldung = "Ohne gültige Lizenz wird die Datei nicht verschoben: " & DateinameEingelesen & " verschieben nach: " & ArchivDateiname
                     Protokoll.WriteEntry(Meldung, 999)
                 End If
 

@@ -20,7 +20,7 @@ Partial Public Class FrmCheckforUpdates
         '------------------------------------------------------------------
         'Updates prüfen
         '------------------------------------------------------------------
-        Dim AktuellerOrdner As String = ""
+        Dim Downloadlink As String = ""
 
         ' With nothing to check, the form closes with No before any request.
         If Updatecheck.CheckforBeta = False And Updatecheck.CheckforFull = False Then
@@ -83,9 +83,9 @@ Partial Public Class FrmCheckforUpdates
                 If InStr(Result, vbCr) > 0 Then
                     Try
 
-                        AktuellerOrdner = Strings.Left(Result, InStr(Result, vbCr) - 1)
-                        If Strings.Left(AktuellerOrdner, 1) <> "h" And Strings.Left(AktuellerOrdner, 1) <> "H" And AktuellerOrdner.Length > 1 Then
-                            AktuellerOrdner = Mid(AktuellerOrdner, 2)
+                        Downloadlink = Strings.Left(Result, InStr(Result, vbCr) - 1)
+                        If Strings.Left(Downloadlink, 1) <> "h" And Strings.Left(Downloadlink, 1) <> "H" And Downloadlink.Length > 1 Then
+                            Downloadlink = Mid(Downloadlink, 2)
                         End If
                         ' Keeps the text after the first CR; the LF of a CRLF is then dropped.
                         Result = Mid(Result, InStr(Result, vbCr) + 1)
@@ -136,8 +136,8 @@ Abschluss:
         End If
 
         ' Without a URL line, the link keeps the address set in the designer.
-        If AktuellerOrdner.Length > 0 Then
-            Me.llblDownloadlink.Text = AktuellerOrdner
+        If Downloadlink.Length > 0 Then
+            Me.llblDownloadlink.Text = Downloadlink
             Me.llblDownloadlink.Font = New System.Drawing.Font(Me.llblDownloadlink.Font.FontFamily.Name, 9)
         End If
 
@@ -155,7 +155,7 @@ Abschluss:
         Me.Close()
     End Sub
 
-    Private Sub LlblWebsite_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llblDownloadlink.LinkClicked
+    Private Sub LlblDownloadlink_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llblDownloadlink.LinkClicked
         Try
             ' Hands the link text to Explorer, which opens it in the default browser; failures are
             ' logged and shown.

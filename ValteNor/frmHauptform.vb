@@ -31,7 +31,6 @@ Public Class frmHauptform
         Dim ProgrammOrdner As String = ""
         Dim Protokollname As String
         Protokollname = "\Admin_Protokoll"
-        Dim ProtokolOrdnerName As String = ""
         
         StatusLeiste_Version.Text = String.Format("V:{0}", My.Application.Info.Version.ToString) &
                                    " vom " & Format(FileDateTime(Application.ExecutablePath), "dd.MM.yyyy")
@@ -323,7 +322,7 @@ Ende:
         Updatecheck.CheckforFull = True
 
         Updatecheck.URL_PHP_FULL = "http://www.updates.example/Dateien/V5/LORVINEX/LORVINEX.PHP"
-        Updatecheck.CurrentFullVersion = 1002
+        Updatecheck.CurrentFullVersion = InterneProgrammVersionNummerKurz
         Updatecheck.ChangeURLPath = "http://www.updates.example/Dateien/V5/LORVINEX/LORVINEXChange.txt"
         Updatecheck.Silent = False
 
@@ -349,10 +348,8 @@ Ende:
     ''' Hausbank", typing "3" is accepted and "x" is rejected.
     ''' </summary>
     Private Sub ComboHausbank_KeyPress(sender As Object, e As KeyPressEventArgs) Handles ComboHausbank.KeyPress
-        If AscW(e.KeyChar) = 8 Then
-            If AscW(e.KeyChar) = 8 Then
-                Exit Sub
-            End If
+        If e.KeyChar = ControlChars.Back Then
+            Exit Sub
         End If
         Dim searchText As String = ComboHausbank.Text
         ' Fügt den KeyChar hinzu, nachdem der Text durch das Löschen abgeschnitten wurde.  
@@ -505,19 +502,18 @@ Ende:
     ''' </summary>
     Private Sub cmdAZBuchungstypen_Click(sender As Object, e As EventArgs) Handles cmdAZBuchungstypen.Click
 
-        Dim OpenDialog As New OpenFileDialog()
         Dim dTable As New DataTable()
-        Dim d As String = "", ID As Integer = 0, boolVorhanden As Boolean = False, AdjustmentComment As String = ""
+        Dim d As String = "", ID As Integer = 0, boolVorhanden As Boolean = False, Buchungsart As String = ""
         Dim AmazonSettlmentFiles As New ArrayList
         Dim dVorhandeneBuchungstypen As List(Of String)
-        Dim ProtocolString As String
-        Dim IMportDateinummer As Integer = 0 'Hier wird mit hochgezählt werden, welche Datei in Bearbeitung ist.
+        Dim NeueBeschreibung As String
+        Dim ImportDateinummer As Integer = 0 'Hier wird mit hochgezählt werden, welche Datei in Bearbeitung ist.
 
         dVorhandeneBuchungstypen = New List(Of String)
         dVorhandeneBuchungstypen.Clear()
 
-        ProtocolString = ""
-        IMportDateinummer = 0
+        NeueBeschreibung = ""
+        ImportDateinummer = 0
 
         Cursor.Current = Cursors.WaitCursor
         'Es dürfen mehrere Dateien geprüft werden.
@@ -598,26 +594,24 @@ Ende:
             'jetzt alle Zeilen abarbeiten...
 
             For Each dRow As DataRow In dTable.Rows
-                AdjustmentComment = ""
-                If AdjustmentComment = "" Then
-                    Try
-                        AdjustmentComment = dRow("amount-description").ToString.Trim
-                    Catch ex As Exception
-                    End Try
-                End If
+                Buchungsart = ""
+                Try
+                    Buchungsart = dRow("amount-description").ToString.Trim
+                Catch ex As Exception
+                End Try
 
                 ' Rows with an empty amount-description, or without that column, add nothing.
-                If AdjustmentComment = "" Then GoTo SkipMeanwhile
+                If Buchungsart = "" Then GoTo NeueZeile
                 boolVorhanden = False
                 ' dVorhandeneBuchungstypen caches lower-cased types already found in the grid,
                 ' which saves a grid scan per row. A type added below is not cached, but its next
                 ' occurrence finds it in the grid, so no duplicate row is created.
-                If (dVorhandeneBuchungstypen.Contains(AdjustmentComment.ToLower) = False) Then
+                If (dVorhandeneBuchungstypen.Contains(Buchungsart.ToLower) = False) Then
                     'neuen Buchungstyp den vorhandenen anfügen
                     'hier schauen, in der DGV Buchungstypen (Tabelle)
                     For ID = 0 To DGVBuchungstypen.Rows.Count - 1
-                        If DGVBuchungstypen.Rows(ID).Cells(0).Value.ToString.Trim.ToLower = AdjustmentComment.ToLower Then
-                            dVorhandeneBuchungstypen.Add(AdjustmentComment.ToLower)
+                        If DGVBuchungstypen.Rows(ID).Cells(0).Value.ToString.Trim.ToLower = Buchungsart.ToLower Then
+                            dVorhandeneBuchungstypen.Add(Buchungsart.ToLower)
                             boolVorhanden = True : Exit For
                         End If
                     Next
@@ -625,29 +619,29 @@ Ende:
                     'boolVorhanden=TRUE, OK
                     boolVorhanden = True
                 End If
-                If boolVorhanden Then GoTo SkipMeanwhile
+                If boolVorhanden Then GoTo NeueZeile
 
                 'Schauen, ob es schon in der DGVBuchungstypen ist, wenn nicht, dann hinzufügen.
-                ProtocolString = ""
+                NeueBeschreibung = ""
                 ' Known types get a German description. Any other type is added with an empty
                 ' description for the user to fill in.
-                If AdjustmentComment.ToLower = "principal" Then ProtocolString = "VKPreis"
-                If AdjustmentComment.ToLower = "fbaperunitfulfillmentfee" Then ProtocolString = "FBA Gebühr"
-                If AdjustmentComment.ToLower = "commission" Then ProtocolString = "Provision"
-                If AdjustmentComment.ToLower = "shipping" Then ProtocolString = "Fracht"
-                If AdjustmentComment.ToLower = "refundcommission" Then ProtocolString = "Rückerstattung"
-                If AdjustmentComment.ToLower = "shippinghb" Then ProtocolString = "Frachterstattung"
-                If AdjustmentComment.ToLower = "giftwrap" Then ProtocolString = "Geschenkverpackung"
-                If AdjustmentComment.ToLower = "giftwrapchargeback" Then ProtocolString = "Geschenkverpackung Rückerstattung"
-                If AdjustmentComment.ToLower = "subscription fee" Then ProtocolString = "Abogebühr"
+                If Buchungsart.ToLower = "principal" Then NeueBeschreibung = "VKPreis"
+                If Buchungsart.ToLower = "fbaperunitfulfillmentfee" Then NeueBeschreibung = "FBA Gebühr"
+                If Buchungsart.ToLower = "commission" Then NeueBeschreibung = "Provision"
+                If Buchungsart.ToLower = "shipping" Then NeueBeschreibung = "Fracht"
+                If Buchungsart.ToLower = "refundcommission" Then NeueBeschreibung = "Rückerstattung"
+                If Buchungsart.ToLower = "shippinghb" Then NeueBeschreibung = "Frachterstattung"
+                If Buchungsart.ToLower = "giftwrap" Then NeueBeschreibung = "Geschenkverpackung"
+                If Buchungsart.ToLower = "giftwrapchargeback" Then NeueBeschreibung = "Geschenkverpackung Rückerstattung"
+                If Buchungsart.ToLower = "subscription fee" Then NeueBeschreibung = "Abogebühr"
 
-                DGVBuchungstypen.Rows.Add(AdjustmentComment, "0", ProtocolString)
-SkipMeanwhile:
+                DGVBuchungstypen.Rows.Add(Buchungsart, "0", NeueBeschreibung)
+NeueZeile:
 
             Next
 Weitermachen:
-            IMportDateinummer += 1
-            PBarFortschritt.Value = IMportDateinummer
+            ImportDateinummer += 1
+            PBarFortschritt.Value = ImportDateinummer
         Next ImportDateiIndex
         PBarFortschritt.Visible = False
         Cursor.Current = Cursors.Default

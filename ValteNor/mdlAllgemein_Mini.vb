@@ -465,7 +465,7 @@ Module mdlAllgemein_Mini
     End Function
 
     Public Function GetAllFilenamesInPath(ByVal path As String, ByVal pattern As String, ByRef arr As ArrayList, Optional ByVal Rekursiv As Boolean = True) As Boolean
-        Dim kunstpfad As String
+        Dim Unterordner As String
         GetAllFilenamesInPath = True
 
         Try
@@ -473,10 +473,10 @@ Module mdlAllgemein_Mini
             ' come before its subfolders.
             arr.AddRange(Directory.GetFiles(path, pattern))
             If Rekursiv Then
-                For Each kunstpfad In Directory.GetDirectories(path)
+                For Each Unterordner In Directory.GetDirectories(path)
                     ' The recursive result is ignored, so only a failure at the top path makes the
                     ' function return False.
-                    GetAllFilenamesInPath(kunstpfad, pattern, arr)
+                    GetAllFilenamesInPath(Unterordner, pattern, arr)
                 Next
             End If
         Catch ex As Exception
