@@ -542,7 +542,7 @@ namespace BpNT {
         
         #region Property Definition
         /// <summary>
-        /// Item is the default member, so callers write Fields("Nr") or Indices.Item("Hash") and
+        /// Item is the default member, so callers write Fields("Nr") or Fields.Item("Nr") and
         /// get the typed AutoField back.
         /// </summary>
         [DispIdAttribute(0)]
@@ -724,7 +724,7 @@ namespace BpNT {
         
         #region Property Definition
         /// <summary>
-        /// Item is the default member, so callers write Fields("Nr") or Indices.Item("Hash") and
+        /// Item is the default member, so callers write Indices("Hash") or Indices.Item("Hash") and
         /// get the typed AutoIndex back.
         /// </summary>
         [DispIdAttribute(0)]
